@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Rez2
     Inherits System.Windows.Forms.Form
+
+    'Форма переопределяет dispose для очистки списка компонентов.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Является обязательной для конструктора форм Windows Forms
+    Private components As System.ComponentModel.IContainer
 
     'ПРИМЕЧАНИЕ. Следующая процедура является обязательной для конструктора форм Windows Forms
     'Для ее изменения используйте конструктор форм Windows Form.  
@@ -2261,4 +2277,138 @@ Partial Class Rez2
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Text69 As System.Windows.Forms.TextBox
+    Friend WithEvents Text68 As System.Windows.Forms.TextBox
+    Friend WithEvents Text67 As System.Windows.Forms.TextBox
+    Friend WithEvents Text66 As System.Windows.Forms.TextBox
+    Friend WithEvents Text65 As System.Windows.Forms.TextBox
+    Friend WithEvents Text64 As System.Windows.Forms.TextBox
+    Friend WithEvents Text63 As System.Windows.Forms.TextBox
+    Friend WithEvents Text62 As System.Windows.Forms.TextBox
+    Friend WithEvents Text61 As System.Windows.Forms.TextBox
+    Friend WithEvents Text60 As System.Windows.Forms.TextBox
+    Friend WithEvents Text59 As System.Windows.Forms.TextBox
+    Friend WithEvents Text58 As System.Windows.Forms.TextBox
+    Friend WithEvents Text56 As System.Windows.Forms.TextBox
+    Friend WithEvents Text57 As System.Windows.Forms.TextBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Text4 As System.Windows.Forms.TextBox
+    Friend WithEvents Text6 As System.Windows.Forms.TextBox
+    Friend WithEvents Text5 As System.Windows.Forms.TextBox
+    Friend WithEvents Text3 As System.Windows.Forms.TextBox
+    Friend WithEvents Text2 As System.Windows.Forms.TextBox
+    Friend WithEvents Text1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Text43 As System.Windows.Forms.TextBox
+    Friend WithEvents Text42 As System.Windows.Forms.TextBox
+    Friend WithEvents Text41 As System.Windows.Forms.TextBox
+    Friend WithEvents Text40 As System.Windows.Forms.TextBox
+    Friend WithEvents Text39 As System.Windows.Forms.TextBox
+    Friend WithEvents Text38 As System.Windows.Forms.TextBox
+    Friend WithEvents Text33 As System.Windows.Forms.TextBox
+    Friend WithEvents Text32 As System.Windows.Forms.TextBox
+    Friend WithEvents Text31 As System.Windows.Forms.TextBox
+    Friend WithEvents Text30 As System.Windows.Forms.TextBox
+    Friend WithEvents Text29 As System.Windows.Forms.TextBox
+    Friend WithEvents Text28 As System.Windows.Forms.TextBox
+    Friend WithEvents Text22 As System.Windows.Forms.TextBox
+    Friend WithEvents Text21 As System.Windows.Forms.TextBox
+    Friend WithEvents Text20 As System.Windows.Forms.TextBox
+    Friend WithEvents Text19 As System.Windows.Forms.TextBox
+    Friend WithEvents Text18 As System.Windows.Forms.TextBox
+    Friend WithEvents Text17 As System.Windows.Forms.TextBox
+    Friend WithEvents Text16 As System.Windows.Forms.TextBox
+    Friend WithEvents Text15 As System.Windows.Forms.TextBox
+    Friend WithEvents Text14 As System.Windows.Forms.TextBox
+    Friend WithEvents Text13 As System.Windows.Forms.TextBox
+    Friend WithEvents Text12 As System.Windows.Forms.TextBox
+    Friend WithEvents Text11 As System.Windows.Forms.TextBox
+    Friend WithEvents Text10 As System.Windows.Forms.TextBox
+    Friend WithEvents Text9 As System.Windows.Forms.TextBox
+    Friend WithEvents Text8 As System.Windows.Forms.TextBox
+    Friend WithEvents Text7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Text49 As System.Windows.Forms.TextBox
+    Friend WithEvents Text50 As System.Windows.Forms.TextBox
+    Friend WithEvents Text51 As System.Windows.Forms.TextBox
+    Friend WithEvents Text52 As System.Windows.Forms.TextBox
+    Friend WithEvents Text53 As System.Windows.Forms.TextBox
+    Friend WithEvents Text54 As System.Windows.Forms.TextBox
+    Friend WithEvents Text55 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Text34 As System.Windows.Forms.TextBox
+    Friend WithEvents Text35 As System.Windows.Forms.TextBox
+    Friend WithEvents Text36 As System.Windows.Forms.TextBox
+    Friend WithEvents Text37 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents HelpToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
 End Class

@@ -1,6 +1,13 @@
 Partial Class Rez2
     Inherits System.Windows.Forms.Form
 
+    Private Sub Rez2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Me.Text = "EKRAN_EDS - [Результаты  расчета]"
+        VivodDan()
+        ViborFormi1()
+        ViborFormi2()
+    End Sub
+
     ''' <summary>
     ''' Reads the temporary result files in a fixed order, shows their values and deletes each file
     ''' once it is read. Each file must exist with at least the number of lines read from it, or
@@ -335,7 +342,7 @@ Partial Class Rez2
         End If
     End Sub
 
-    Private Sub ОПрограммеToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ОПрограммеToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
         Dim tt
         ' Shell returns the Notepad process ID at once and does not wait for Notepad to close.
         tt = Shell("notepad " + My.Application.Info.DirectoryPath + "\О программе.txt")

@@ -480,7 +480,7 @@ Partial Class Rez3
         Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label14.Location = New System.Drawing.Point(272, 48)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(70, 17)
+        Me.Label14.Size = New System.Drawing.Size(139, 17)
         Me.Label14.TabIndex = 36
         Me.Label14.Text = " В .........................."
         '
@@ -508,7 +508,7 @@ Partial Class Rez3
         Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label15.Location = New System.Drawing.Point(272, 69)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(70, 17)
+        Me.Label15.Size = New System.Drawing.Size(141, 17)
         Me.Label15.TabIndex = 39
         Me.Label15.Text = " С .........................."
         '
@@ -536,7 +536,7 @@ Partial Class Rez3
         Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label16.Location = New System.Drawing.Point(147, 90)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(200, 17)
+        Me.Label16.Size = New System.Drawing.Size(285, 17)
         Me.Label16.TabIndex = 42
         Me.Label16.Text = "в контуре заземления ...................."
         '
@@ -564,7 +564,7 @@ Partial Class Rez3
         Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.Label17.Location = New System.Drawing.Point(11, 117)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(330, 17)
+        Me.Label17.Size = New System.Drawing.Size(421, 17)
         Me.Label17.TabIndex = 45
         Me.Label17.Text = "Ток в контуре заземления........................................................."
         '
@@ -735,20 +735,20 @@ Partial Class Rez3
         '
         'GroupBox2
         '
-        Me.GroupBox2.Controls.Add(Me.Label13)
         Me.GroupBox2.Controls.Add(Me.Text34)
+        Me.GroupBox2.Controls.Add(Me.Text35)
+        Me.GroupBox2.Controls.Add(Me.Text36)
+        Me.GroupBox2.Controls.Add(Me.Text37)
+        Me.GroupBox2.Controls.Add(Me.Text38)
+        Me.GroupBox2.Controls.Add(Me.Label13)
         Me.GroupBox2.Controls.Add(Me.Label43)
         Me.GroupBox2.Controls.Add(Me.Label14)
-        Me.GroupBox2.Controls.Add(Me.Text35)
         Me.GroupBox2.Controls.Add(Me.Label44)
         Me.GroupBox2.Controls.Add(Me.Label15)
-        Me.GroupBox2.Controls.Add(Me.Text36)
         Me.GroupBox2.Controls.Add(Me.Label46)
         Me.GroupBox2.Controls.Add(Me.Label16)
-        Me.GroupBox2.Controls.Add(Me.Text37)
         Me.GroupBox2.Controls.Add(Me.Label45)
         Me.GroupBox2.Controls.Add(Me.Label17)
-        Me.GroupBox2.Controls.Add(Me.Text38)
         Me.GroupBox2.Controls.Add(Me.Label47)
         Me.GroupBox2.Location = New System.Drawing.Point(12, 356)
         Me.GroupBox2.Name = "GroupBox2"
@@ -786,18 +786,18 @@ Partial Class Rez3
         '
         'GroupBox5
         '
-        Me.GroupBox5.Controls.Add(Me.Label7)
         Me.GroupBox5.Controls.Add(Me.Text49)
+        Me.GroupBox5.Controls.Add(Me.Text50)
+        Me.GroupBox5.Controls.Add(Me.Text51)
+        Me.GroupBox5.Controls.Add(Me.Text52)
+        Me.GroupBox5.Controls.Add(Me.Text53)
+        Me.GroupBox5.Controls.Add(Me.Label7)
         Me.GroupBox5.Controls.Add(Me.Label11)
         Me.GroupBox5.Controls.Add(Me.Label32)
-        Me.GroupBox5.Controls.Add(Me.Text50)
         Me.GroupBox5.Controls.Add(Me.Label41)
         Me.GroupBox5.Controls.Add(Me.Label34)
-        Me.GroupBox5.Controls.Add(Me.Text51)
         Me.GroupBox5.Controls.Add(Me.Label5)
-        Me.GroupBox5.Controls.Add(Me.Text52)
         Me.GroupBox5.Controls.Add(Me.Label6)
-        Me.GroupBox5.Controls.Add(Me.Text53)
         Me.GroupBox5.Location = New System.Drawing.Point(523, 28)
         Me.GroupBox5.Name = "GroupBox5"
         Me.GroupBox5.Size = New System.Drawing.Size(486, 155)

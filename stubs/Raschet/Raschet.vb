@@ -9,7 +9,7 @@ Module Raschet
     Const Sigma As Double = 0.0000000567
 
     Dim Ish(45) As String
-    Dim Tok, D1, D2, Eps1, Eps2, Eps12, H1, H2, Qs As Double
+    Dim Tok, D1, D2, Eps1, Eps2, Eps12, H1, H2 As Double
     Dim P1(3), P2(3) As Double
 
     Sub Main(ByVal args() As String)
@@ -86,9 +86,8 @@ Module Raschet
         ZapisFile("su.txt", U1(1), U1(2), U1(3), U2(1), U2(2), U2(3))
         Dim K1, K2, Ka As Double
         K1 = T1(ku, kk) + 273.15 : K2 = T2(ku, kk) + 273.15 : Ka = Ta(ku) + 273.15
-        Qs = 0 : If ku = 1 Then Qs = Val(Ish(34)) * Val(Ish(35)) * D2
         ZapisFile("temp.txt", H1 * Math.PI * D1 * (T1(ku, kk) - T2(ku, kk)), Eps12 * Sigma * Math.PI * D1 * (K1 ^ 4 - K2 ^ 4), _
-                  H2 * Math.PI * D2 * (T2(ku, kk) - Ta(ku)), Eps2 * Sigma * Math.PI * D2 * (K2 ^ 4 - Ka ^ 4), Qs, P1(kk), P2(kk))
+                  H2 * Math.PI * D2 * (T2(ku, kk) - Ta(ku)), Eps2 * Sigma * Math.PI * D2 * (K2 ^ 4 - Ka ^ 4), Solnce(ku = 1), P1(kk), P2(kk))
         ZapisFile("temp2.txt", T1(1, 1), T1(1, 2), T1(1, 3), T2(1, 1), T2(1, 2), T2(1, 3), _
                   T1(2, 1), T1(2, 2), T1(2, 3), T2(2, 1), T2(2, 2), T2(2, 3), maxT1, maxT2, Ta(2), Ta(1))
         ZapisFile("pch4.txt", R20, RT, Rac, Kd)
@@ -103,11 +102,17 @@ Module Raschet
     ''' Temperatures of bus and enclosure of phase k with the losses multiplied by s.
     ''' </summary>
     Sub Nagrev(ByVal Naruzh As Boolean, ByVal Ta As Double, ByVal k As Integer, ByVal s As Double, ByRef T1 As Double, ByRef T2 As Double)
-        Qs = 0
-        If Naruzh Then Qs = Val(Ish(34)) * Val(Ish(35)) * D2
-        T2 = Balans((P1(k) + P2(k)) * s + Qs, H2, D2, Eps2, Ta)
+        T2 = Balans((P1(k) + P2(k)) * s + Solnce(Naruzh), H2, D2, Eps2, Ta)
         T1 = Balans(P1(k) * s, H1, D1, Eps12, T2)
     End Sub
+
+    ''' <summary>
+    ''' Heat from solar radiation on the enclosure, outdoors only.
+    ''' </summary>
+    Function Solnce(ByVal Naruzh As Boolean) As Double
+        If Naruzh Then Return Val(Ish(34)) * Val(Ish(35)) * D2
+        Return 0
+    End Function
 
     ''' <summary>
     ''' Solves P = h·πD·(T − To) + ε·σ·πD·(K⁴ − Ko⁴) for T by bisection.

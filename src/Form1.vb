@@ -21,9 +21,12 @@ Public Class Form1
         SaveFileProc(PromFileForInput)
         ' Расчетная программа пишет файлы результатов, которые читают Rez2 и Rez3.
         Shell(My.Application.Info.DirectoryPath & "\Raschet.exe " & PromFileForInput, AppWinStyle.Hide, True)
+        ' Открытая форма результатов закрывается, чтобы новая прочла новые файлы.
         If VidRas = 3 Then
+            Rez3.Close()
             Rez3.Show()
         Else
+            Rez2.Close()
             Rez2.Show()
         End If
     End Sub

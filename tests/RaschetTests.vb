@@ -11,10 +11,10 @@ Public Class RaschetTests
                      Assert.Equal("10000", rez.Text7.Text)
                      Dim poteri = Val(rez.Text1.Text)
                      Assert.True(poteri > 0)
-                     rez.Close()
 
                      Prog.Forms.Form1.Text1.Text = "12000"
                      Prog.Forms.Form1.ToolStripButton2.PerformClick()
+                     Assert.Single(Application.OpenForms.OfType(Of Rez2))
                      Assert.Equal("12000", Prog.Forms.Rez2.Text7.Text)
                      Assert.True(Val(Prog.Forms.Rez2.Text1.Text) > poteri)
                  End Sub)

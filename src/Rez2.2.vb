@@ -68,7 +68,7 @@ Partial Friend Class Rez2
         
         Dim bb As String
         ' From here on, a failing step is skipped and execution continues with the next line. Err
-        ' is checked only after GetObject.
+        ' is checked after GetObject, CreateObject, the document's opening or saving, and the macros.
         On Error Resume Next
         Form1.CMDialog1Save.FileName = ""
         Form1.CMDialog1Save.Filter = "Документ(*.doc)|*.doc"
@@ -147,8 +147,9 @@ Partial Friend Class Rez2
 		' instance is created instead.
 		objAcad = GetObject(, "Word.Application")
 		If Err.Number <> 0 Then
-			objAcad = CreateObject("Word.Application")
 			Err.Clear()
+			objAcad = CreateObject("Word.Application")
+			If Err.Number <> 0 Then GoTo OshibkaWord
 		End If
 		objAcad.Visible = True
 		
@@ -166,6 +167,8 @@ Partial Friend Class Rez2
             objAcad.ActiveDocument.SaveAs(Filename:=bb)
         End If
         
+        ' A document that could not be opened, made or saved leaves nothing for the macros.
+        If Err.Number <> 0 Then GoTo OshibkaWord
         AppActivate("Microsoft Word")
         Err.Clear()
 		
@@ -225,7 +228,10 @@ Partial Friend Class Rez2
         ' Runs last, after every section macro.
         objAcad.run(macroname:="макрос2")
         
-        ' The temporary files are deleted only after the last macro call has returned.
+OshibkaWord:
+        ' Word could not be started, the document not opened or saved, or a macro failed.
+        If Err.Number <> 0 Then MsgBox("Отчет не сохранен: " & Err.Description, MsgBoxStyle.Critical)
+        ' The temporary files are deleted only after the last macro call has returned or Word has failed.
         Kill("c:\эдс2.jpg")
         Kill("c:\PromWordVvod.txt")
         Kill("c:\PromWordVivod.txt")

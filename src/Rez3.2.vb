@@ -211,9 +211,10 @@ Partial Friend Class Rez3
         ' is set and a new instance is created.
         objAcad = GetObject(, "Word.Application")
         If Err().Number Then
-            objAcad = CreateObject("Word.Application")
             ' The error is cleared so a failed attach is not mistaken for a later failure.
             Err().Clear()
+            objAcad = CreateObject("Word.Application")
+            If Err().Number Then GoTo OshibkaWord
         End If
         objAcad.Visible = True
 
@@ -235,6 +236,8 @@ Partial Friend Class Rez3
 
 
         End If
+        ' A document that could not be opened, made or saved leaves nothing for the macros.
+        If Err().Number Then GoTo OshibkaWord
         AppActivate("Microsoft Word")
 
         Err().Clear()
@@ -273,7 +276,10 @@ Partial Friend Class Rez3
 
 
 
-        ' The temporary files are removed only after every macro has run. The picture and both
+OshibkaWord:
+        ' Word could not be started, the document not opened or saved, or a macro failed.
+        If Err().Number Then MsgBox("Отчет не сохранен: " & Err().Description, MsgBoxStyle.Critical)
+        ' The temporary files are removed only after every macro has run or Word has failed. The picture and both
         ' text files were written for the document, so they must outlive the macro calls.
         Kill("c:\эдс2.jpg")
 

@@ -42,6 +42,37 @@ Public Class OtchetTests
                  End Sub)
     End Sub
 
+    ' Word fails on the template that is missing: the user is told, and no temporary file stays.
+    <Theory>
+    <InlineData(1)>
+    <InlineData(3)>
+    Public Sub FailingWord_IsReported_AndLeavesNoTemporaryFiles(ByVal nomer As Integer)
+        NaPotoke(Sub()
+                     Dim imya = IO.Path.Combine(IO.Path.GetTempPath(), "otchet_oshibka_test.doc")
+                     Dim shablon = IO.Path.Combine(Prog.Application.Info.DirectoryPath, "EKRAN_Resource", "EKRAN.dot")
+                     IO.File.Delete(imya)
+                     Raschet(nomer, 0, 0)
+                     Dim soobshenie As Form = Nothing
+                     Dim t As New Timer With {.Interval = 200}
+                     AddHandler t.Tick, Sub()
+                                            soobshenie = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso Not Vse(f).OfType(Of ComboBox).Any())
+                                            If soobshenie IsNot Nothing Then t.Stop() : soobshenie.Close()
+                                        End Sub
+                     IO.File.Move(shablon, shablon & ".bak")
+                     Try
+                         t.Start()
+                         OtvetDialogu(imya)
+                         Call If(nomer = 3, Prog.Forms.Rez3.ToolStripButton1, Prog.Forms.Rez2.ToolStripButton1).PerformClick()
+                     Finally
+                         t.Stop()
+                         IO.File.Move(shablon & ".bak", shablon)
+                     End Try
+                     Assert.NotNull(soobshenie)
+                     Assert.False(IO.File.Exists(imya))
+                     Assert.False(IO.File.Exists("c:/PromWordVivod.txt"))
+                 End Sub)
+    End Sub
+
     <Fact>
     Public Sub CancelledReport_LeavesNoTemporaryFiles()
         NaPotoke(Sub()

@@ -49,7 +49,7 @@ Module Module1
     ''' <summary>
     ''' Object typing makes calls late-bound; member names are checked only at run time.
     ''' </summary>
-    Public objAcad As Object
+    Public objWord As Object
     Public objDoc As Object
 
 End Module

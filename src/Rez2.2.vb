@@ -145,26 +145,26 @@ Partial Friend Class Rez2
 		On Error Resume Next
 		' GetObject attaches to a running Word. If none is running it raises an error, and a new
 		' instance is created instead.
-		objAcad = GetObject(, "Word.Application")
+		objWord = GetObject(, "Word.Application")
 		If Err.Number <> 0 Then
 			Err.Clear()
-			objAcad = CreateObject("Word.Application")
+			objWord = CreateObject("Word.Application")
 			If Err.Number <> 0 Then GoTo OshibkaWord
 		End If
-		objAcad.Visible = True
+		objWord.Visible = True
 		
         bb = cc
         ' Dir returns an empty string when the file does not exist. An existing document is opened
         ' and its whole content cut, so the macros rebuild it. Otherwise a new document is made
         ' from the template and saved under the chosen name before any macro runs.
         If UCase(Dir(bb)) <> "" Then
-            objAcad.Documents.Open(Filename:=bb)
-            objAcad.Selection.WholeStory()
-            objAcad.Selection.Cut()
+            objWord.Documents.Open(Filename:=bb)
+            objWord.Selection.WholeStory()
+            objWord.Selection.Cut()
             
         Else
-            objAcad.Documents.Add(Template:=My.Application.Info.DirectoryPath & "\EKRAN_Resource\EKRAN.dot")
-            objAcad.ActiveDocument.SaveAs(Filename:=bb)
+            objWord.Documents.Add(Template:=My.Application.Info.DirectoryPath & "\EKRAN_Resource\EKRAN.dot")
+            objWord.ActiveDocument.SaveAs(Filename:=bb)
         End If
         
         ' A document that could not be opened, made or saved leaves nothing for the macros.
@@ -174,59 +174,59 @@ Partial Friend Class Rez2
 		
 		' These four macros always run. is2 adds sections: values 1 and 4 run the same pair. is6 =
 		' 1 runs both 27 and 28, 2 runs only 27, 3 runs only 28. Any other value adds nothing.
-		objAcad.run(macroname:="макрос15")
-        objAcad.run(macroname:="макрос17")
-        objAcad.run(macroname:="макрос18")
-        objAcad.run(macroname:="макрос19")
+		objWord.run(macroname:="макрос15")
+        objWord.run(macroname:="макрос17")
+        objWord.run(macroname:="макрос18")
+        objWord.run(macroname:="макрос19")
 		
         If is2 = 1 Then
             
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
             
         End If
 		
         If is2 = 2 Then
             
             
-            objAcad.run(macroname:="макрос20")
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
-            objAcad.run(macroname:="макрос24")
+            objWord.run(macroname:="макрос20")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос24")
             
         End If
 		
         If is2 = 3 Then
             
-            objAcad.run(macroname:="макрос20")
-            objAcad.run(macroname:="макрос21")
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
-            objAcad.run(macroname:="макрос25")
+            objWord.run(macroname:="макрос20")
+            objWord.run(macroname:="макрос21")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос25")
             
         End If
 		
 		If is2 = 4 Then
             
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
         End If
 		If is6 = 1 Then
             
-            objAcad.run(macroname:="макрос27")
-            objAcad.run(macroname:="макрос28")
+            objWord.run(macroname:="макрос27")
+            objWord.run(macroname:="макрос28")
         End If
         If is6 = 2 Then
             
-            objAcad.run(macroname:="макрос27")
+            objWord.run(macroname:="макрос27")
            
         End If
         If is6 = 3 Then
             
-            objAcad.run(macroname:="макрос28")
+            objWord.run(macroname:="макрос28")
         End If
         ' Runs last, after every section macro.
-        objAcad.run(macroname:="макрос2")
+        objWord.run(macroname:="макрос2")
         
 OshibkaWord:
         ' Word could not be started, the document not opened or saved, or a macro failed.

@@ -209,30 +209,30 @@ Partial Friend Class Rez3
         On Error Resume Next
         ' This attaches to a running Word if there is one. When none is running, the error number
         ' is set and a new instance is created.
-        objAcad = GetObject(, "Word.Application")
+        objWord = GetObject(, "Word.Application")
         If Err().Number Then
             ' The error is cleared so a failed attach is not mistaken for a later failure.
             Err().Clear()
-            objAcad = CreateObject("Word.Application")
+            objWord = CreateObject("Word.Application")
             If Err().Number Then GoTo OshibkaWord
         End If
-        objAcad.Visible = True
+        objWord.Visible = True
 
         riga = file3
 
         ' Dir returns an empty string when no file exists at that path.
         If UCase(Dir(riga)) <> "" Then
-            objAcad.Documents.Open(Filename:=riga)
+            objWord.Documents.Open(Filename:=riga)
             ' The whole content of the existing document is cut out, so the macros run on an empty
             ' document rather than adding to the old text.
-            objAcad.Selection.WholeStory()
-            objAcad.Selection.Cut()
+            objWord.Selection.WholeStory()
+            objWord.Selection.Cut()
 
         Else
             ' A new document is created from EKRAN.dot and saved at once under the chosen name, so
             ' both branches end with a document at that path.
-            objAcad.Documents.Add(Template:=(My.Application.Info.DirectoryPath() & "\EKRAN_Resource\" & "EKRAN.dot"))
-            objAcad.ActiveDocument.SaveAs(Filename:=riga)
+            objWord.Documents.Add(Template:=(My.Application.Info.DirectoryPath() & "\EKRAN_Resource\" & "EKRAN.dot"))
+            objWord.ActiveDocument.SaveAs(Filename:=riga)
 
 
         End If
@@ -242,36 +242,36 @@ Partial Friend Class Rez3
 
         Err().Clear()
         ' These four macros run in this order for every calculation.
-        objAcad.run(macroname:="макрос15") ' - самое последнее и настоящее
-        objAcad.run(macroname:="макрос17")
-        objAcad.run(macroname:="макрос18")
-        objAcad.run(macroname:="макрос19")
+        objWord.run(macroname:="макрос15") ' - самое последнее и настоящее
+        objWord.run(macroname:="макрос17")
+        objWord.run(macroname:="макрос18")
+        objWord.run(macroname:="макрос19")
 
         ' Only the values 1, 2 and 3 add macros. Each step runs a longer list in a fixed order,
         ' and any other value adds none.
         If is2 = 1 Then
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
         End If
         If is2 = 2 Then
-            objAcad.run(macroname:="макрос20")
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
-            objAcad.run(macroname:="макрос24")
+            objWord.run(macroname:="макрос20")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос24")
         End If
         If is2 = 3 Then
-            objAcad.run(macroname:="макрос20")
-            objAcad.run(macroname:="макрос21")
-            objAcad.run(macroname:="макрос22")
-            objAcad.run(macroname:="макрос1")
-            objAcad.run(macroname:="макрос25")
+            objWord.run(macroname:="макрос20")
+            objWord.run(macroname:="макрос21")
+            objWord.run(macroname:="макрос22")
+            objWord.run(macroname:="макрос1")
+            objWord.run(macroname:="макрос25")
         End If
 
         ' Exactly one of these two macros always runs. Any value other than 1 selects макрос4.
         If is6 = 1 Then
-            objAcad.run(macroname:="макрос3")
+            objWord.run(macroname:="макрос3")
         Else
-            objAcad.run(macroname:="макрос4")
+            objWord.run(macroname:="макрос4")
         End If
 
 

@@ -13,7 +13,6 @@ Partial Friend Class Rez2
 	Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
 		Dim cc As Object
 		Dim fileNum As Short
-		Dim TEXT(100) As Object
 		' The image is copied to a fixed path. Both the cancel branch and the end of the method
 		' delete it.
 		FileCopy(My.Application.Info.DirectoryPath & "\EKRAN_Resource\Label.jpg", "c:\эдс2.jpg")
@@ -66,7 +65,6 @@ Partial Friend Class Rez2
        
         FileClose(1)
         
-        Dim bb As String
         ' From here on, a failing step is skipped and execution continues with the next line. Err
         ' is checked after GetObject, CreateObject, the document's opening or saving, and the macros.
         On Error Resume Next
@@ -153,18 +151,17 @@ Partial Friend Class Rez2
 		End If
 		objWord.Visible = True
 		
-        bb = cc
         ' Dir returns an empty string when the file does not exist. An existing document is opened
         ' and its whole content cut, so the macros rebuild it. Otherwise a new document is made
         ' from the template and saved under the chosen name before any macro runs.
-        If UCase(Dir(bb)) <> "" Then
-            objWord.Documents.Open(Filename:=bb)
+        If UCase(Dir(cc)) <> "" Then
+            objWord.Documents.Open(Filename:=cc)
             objWord.Selection.WholeStory()
             objWord.Selection.Cut()
             
         Else
             objWord.Documents.Add(Template:=My.Application.Info.DirectoryPath & "\EKRAN_Resource\EKRAN.dot")
-            objWord.ActiveDocument.SaveAs(Filename:=bb)
+            objWord.ActiveDocument.SaveAs(Filename:=cc)
         End If
         
         ' A document that could not be opened, made or saved leaves nothing for the macros.

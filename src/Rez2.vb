@@ -343,8 +343,7 @@ Partial Class Rez2
     End Sub
 
     Private Sub ОПрограммеToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripButton.Click
-        Dim tt
-        ' Shell returns the Notepad process ID at once and does not wait for Notepad to close.
-        tt = Shell("notepad " + My.Application.Info.DirectoryPath + "\О программе.txt")
+        ' Shell returns at once and does not wait for Notepad to close.
+        Shell("notepad " + My.Application.Info.DirectoryPath + "\О программе.txt")
     End Sub
 End Class

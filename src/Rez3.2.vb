@@ -13,9 +13,6 @@ Partial Friend Class Rez3
         Dim I As Short
 
 
-        Dim r(100) As Object
-
-
         FileCopy(My.Application.Info.DirectoryPath() & "\EKRAN_Resource\" & "Label.jpg", "c:\эдс2.jpg")
 
         I = FreeFile()
@@ -204,7 +201,6 @@ Partial Friend Class Rez3
         PrintLine(I, Text51.Text)
 
         FileClose(1)
-        Dim riga As Object
 
         On Error Resume Next
         ' This attaches to a running Word if there is one. When none is running, the error number
@@ -218,11 +214,9 @@ Partial Friend Class Rez3
         End If
         objWord.Visible = True
 
-        riga = file3
-
         ' Dir returns an empty string when no file exists at that path.
-        If UCase(Dir(riga)) <> "" Then
-            objWord.Documents.Open(Filename:=riga)
+        If UCase(Dir(file3)) <> "" Then
+            objWord.Documents.Open(Filename:=file3)
             ' The whole content of the existing document is cut out, so the macros run on an empty
             ' document rather than adding to the old text.
             objWord.Selection.WholeStory()
@@ -232,7 +226,7 @@ Partial Friend Class Rez3
             ' A new document is created from EKRAN.dot and saved at once under the chosen name, so
             ' both branches end with a document at that path.
             objWord.Documents.Add(Template:=(My.Application.Info.DirectoryPath() & "\EKRAN_Resource\" & "EKRAN.dot"))
-            objWord.ActiveDocument.SaveAs(Filename:=riga)
+            objWord.ActiveDocument.SaveAs(Filename:=file3)
 
 
         End If

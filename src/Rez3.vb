@@ -92,11 +92,8 @@ Partial Friend Class Rez3
 	''' on disk.
 	''' </summary>
 	Public Sub VivodDan()
-		Dim SSUD As String ' Скорость потока на входе в коллектор от скорости звука
 		Dim rformi As Integer ' Cскорости звука и выбор формы частей камеры 4 МКС от KEMA
-		Dim duvt As String ' Время срабатывания
 		Dim mout As Object ' Масса воздуха в емкости
-		Dim dtvt As String ' Температура газа
 		Dim kiz As Integer
 		Dim kin As Integer
 		Dim skin As Integer
@@ -106,7 +103,6 @@ Partial Friend Class Rez3
         Dim ASS(6) As Object
         Dim rr(5) As Object
         Dim tvh(6) As Object
-		Dim xxxx As String
 		disk = "c:"
 		' Each LineInput takes the next line, so the order of lines in the file decides which box
 		' gets which value. Reading past the last line throws.

@@ -20,7 +20,7 @@ Partial Friend Class Rez2
 		fileNum = FreeFile
 		FileOpen(fileNum, "c:\PromWordVvod.txt", OpenMode.Output)
 		
-		PrintLine(fileNum, Form1.text36.Text)
+		PrintLine(fileNum, Form1.Text36.Text)
 		PrintLine(fileNum, Form1.Text35.Text)
         PrintLine(fileNum, Form1.Combo2.Text)
 		PrintLine(fileNum, Form1.Text23.Text)
@@ -63,7 +63,7 @@ Partial Friend Class Rez2
         PrintLine(fileNum, Form1.Text33.Text)
         PrintLine(fileNum, Form1.Text34.Text)
        
-        FileClose(1)
+        FileClose(fileNum)
         
         ' From here on, a failing step is skipped and execution continues with the next line. Err
         ' is checked after GetObject, CreateObject, the document's opening or saving, and the macros.
@@ -137,7 +137,7 @@ Partial Friend Class Rez2
         PrintLine(fileNum, Text53.Text)
         PrintLine(fileNum, Text54.Text)
         PrintLine(fileNum, Text55.Text)
-        FileClose(1)
+        FileClose(fileNum)
       
         
 		On Error Resume Next

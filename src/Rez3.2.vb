@@ -21,7 +21,7 @@ Partial Friend Class Rez3
         ' inserting, removing or reordering a line shifts every later value.
         FileOpen(I, "c:\PromWordVvod.txt", OpenMode.Output)
         '1
-        PrintLine(I, Form1.text36.Text)
+        PrintLine(I, Form1.Text36.Text)
         '2
         PrintLine(I, Form1.Text35.Text)
         '3
@@ -106,7 +106,7 @@ Partial Friend Class Rez3
         PrintLine(I, Form1.Text34.Text)
         ' Both temporary files are written to fixed paths in the root of drive C, so the program
         ' needs write access there.
-        FileClose(1)
+        FileClose(I)
         'вывод на печать
         On Error Resume Next
         ' Cleared first so that cancelling the dialog leaves an empty name, which the check below
@@ -200,7 +200,7 @@ Partial Friend Class Rez3
         '35
         PrintLine(I, Text51.Text)
 
-        FileClose(1)
+        FileClose(I)
 
         On Error Resume Next
         ' This attaches to a running Word if there is one. When none is running, the error number
